@@ -1,0 +1,32 @@
+Imports Xunit
+
+Public Class Form1Tests
+    Private Function ShowForm() As VoiceAndSound.Form1
+        Dim form As New VoiceAndSound.Form1()
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub StartsWithTheKeysAndMenus()
+        Assert.Equal(GetType(VoiceAndSound.Form1), GetType(VoiceAndSound.Form1).Assembly.EntryPoint.DeclaringType)
+        Using form = ShowForm()
+            Assert.Equal("Voice&Sound", form.Text)
+            Assert.Equal("Pianolla", form.Controls("Label1").Text)
+            For n = 1 To 8
+                Assert.IsType(Of Button)(form.Controls("Button" & n))
+            Next
+            Dim menu = form.MainMenuStrip.Items
+            Assert.Equal({"Pomoc", "Cena", "Autor"}, menu.Cast(Of ToolStripItem).Select(Function(i) i.Text))
+            Dim pomoc = CType(menu(0), ToolStripMenuItem), cena = CType(menu(1), ToolStripMenuItem)
+            Dim autor = CType(menu(2), ToolStripMenuItem)
+            Assert.Equal("Windows Info", pomoc.DropDownItems(0).Text)
+            Assert.Equal("Darmo !!!", cena.DropDownItems(0).Text)
+            Assert.Equal("dorvitia8.", autor.DropDownItems(0).Text)
+            Assert.Equal("npage.de", CType(autor.DropDownItems(0), ToolStripMenuItem).DropDownItems(0).Text)
+            Assert.Equal("dorvitia@", autor.DropDownItems(2).Text)
+            Assert.Equal("gmail.com", CType(autor.DropDownItems(2), ToolStripMenuItem).DropDownItems(0).Text)
+        End Using
+    End Sub
+End Class
