@@ -29,4 +29,22 @@ Public Class Form1Tests
             Assert.Equal("gmail.com", CType(autor.DropDownItems(2), ToolStripMenuItem).DropDownItems(0).Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub KeyPlaysItsNoteToTheSoundCard()
+        ' The notes reach the test's own folder through the project reference; the sound card stand-in writes keys.raw there.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        IO.File.Delete("keys.raw")
+        Using form = ShowForm()
+            form.Button3.PerformClick()
+            Dim deadline = Now.AddSeconds(10)
+            Do Until Now > deadline OrElse (IO.File.Exists("keys.raw") AndAlso New IO.FileInfo("keys.raw").Length >= 8820)
+                Threading.Thread.Sleep(100)
+            Loop
+            VoiceAndSound.My.Computer.Audio.Stop()
+            Dim played = IO.File.ReadAllBytes("keys.raw")
+            Assert.Equal(8820, played.Length)
+            Assert.Equal(IO.File.ReadAllBytes("ap2.wav").Skip(44).Take(8820), played)
+        End Using
+    End Sub
 End Class
