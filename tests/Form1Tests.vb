@@ -47,4 +47,27 @@ Public Class Form1Tests
             Assert.Equal(IO.File.ReadAllBytes("ap2.wav").Skip(44).Take(8820), played)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub WindowsInfoStartsWinver()
+        ' The winver.exe stand-in is found on PATH; Mono runs it as "mono winver.exe", so it is known by its command line.
+        Using form = ShowForm()
+            form.WindowsInfoToolStripMenuItem.PerformClick()
+            Dim winver As Diagnostics.Process = Nothing
+            Dim deadline = Now.AddSeconds(10)
+            Do Until winver IsNot Nothing OrElse Now > deadline
+                winver = Diagnostics.Process.GetProcesses().FirstOrDefault(AddressOf RunsWinver)
+            Loop
+            Assert.NotNull(winver)
+            winver.Kill()
+        End Using
+    End Sub
+
+    Private Function RunsWinver(process As Diagnostics.Process) As Boolean
+        Try
+            Return IO.File.ReadAllText("/proc/" & process.Id & "/cmdline").EndsWith("winver.exe" & vbNullChar)
+        Catch ex As IO.IOException
+            Return False ' the process ended meanwhile
+        End Try
+    End Function
 End Class
