@@ -57,6 +57,7 @@ Public Class Form1Tests
             Dim deadline = Now.AddSeconds(10)
             Do Until winver IsNot Nothing OrElse Now > deadline
                 winver = Diagnostics.Process.GetProcesses().FirstOrDefault(AddressOf RunsWinver)
+                Threading.Thread.Sleep(100)
             Loop
             Assert.NotNull(winver)
             winver.Kill()
