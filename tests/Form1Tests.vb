@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class Form1Tests
     Private Function ShowForm() As VoiceAndSound.Form1
         Dim form As New VoiceAndSound.Form1()
